@@ -12,7 +12,10 @@ Public Class AdbRunner
         mycommand.StartInfo.Arguments = myarg
         mycommand.StartInfo.CreateNoWindow = True
         mycommand.Start()
+        mycommand.StandardOutput.ReadToEnd()
         mycommand.WaitForExit()
+        mycommand.StandardOutput.Close()
+        mycommand.Dispose()
     End Sub
     '*
     '* Runs adb with the given arguments
@@ -34,6 +37,8 @@ Public Class AdbRunner
         ' the pipe and both sides would block.
         Dim output_string As String = outputReader.ReadToEnd
         myprocess.WaitForExit()
+        outputReader.Close()
+        myprocess.Dispose()
         Return output_string
 
     End Function
