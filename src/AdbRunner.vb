@@ -60,7 +60,7 @@ Public Class AdbRunner
     Public Sub dump_logcat()
         ' The -d flag makes logcat print the current log and exit, so the read can finish. Without
         ' it logcat keeps streaming and this call never returns.
-        MsgBox(output("logcat -d").ToString)
+        MsgBox(output("logcat -d"))
     End Sub
     '*
     '* clearing the log before reading it
